@@ -53,6 +53,6 @@ Public NotInheritable Class SettingsForm
     End Sub
 
     Private Sub SecondaryButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton2.Click
-        Frm_Main.SetStatusText("إعداد اتصال الخادم", "حفظ الاعدادات")
+        frmMain.SetStatusText("إعداد اتصال الخادم", "حفظ الاعدادات")
     End Sub
 End Class
