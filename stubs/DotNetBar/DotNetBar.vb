@@ -210,9 +210,13 @@ Namespace DevComponents.DotNetBar.Metro
         Public Property QatRemoveItemText As String
     End Class
 
-    ' A status strip that shows the text of each of its LabelItems.
+    ' A status strip of the size the designer gives it, that shows the text of each of its LabelItems.
     Public Class MetroStatusBar
         Inherits StatusStrip
+
+        Public Sub New()
+            AutoSize = False
+        End Sub
 
         Public ReadOnly Property BackgroundStyle As New ElementStyle
         Public Property ContainerControlProcessDialogKey As Boolean
